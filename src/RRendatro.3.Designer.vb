@@ -1,0 +1,4 @@
+Partial Class RRendatro
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
