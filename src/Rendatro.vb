@@ -41,8 +41,8 @@ Public Class Rendatro : Implements IInvoicePrint
     Private ParentFolderName As String
     Private ParamTable As Hashtable
     ''' <summary>
-    ''' These running totals are class fields that CreatePrint only adds to, so they carry over if
-    ''' CreatePrint runs again on the same instance.
+    ''' Running quantity totals of the slip. CreatePrint starts them from zero, so each slip counts
+    ''' only its own lines.
     ''' </summary>
     Private TotalQuantity As Double
     Private TotalQunatity4Case As Double
@@ -56,6 +56,8 @@ Public Class Rendatro : Implements IInvoicePrint
 
         Try
             currentStep = "1"
+            TotalQuantity = 0
+            TotalQunatity4Case = 0
 
             Dim ReturnValue As String
             Dim INDENTNO As String = ""

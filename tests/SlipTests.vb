@@ -102,4 +102,13 @@ Public Class SlipTests
         Assert.EndsWith("2", noStore.Message)
     End Sub
 
+    <Fact>
+    Public Sub SecondSlipOnOnePrintCountsOnlyItsOwnLines()
+        Dim host As SlipHost = SlipHost.Create(Site)
+        host.Print({"1", "1", "2026-11-02", "GRN", "101", "Goods Receipt"})
+        Dim second As String() = Lines(host.Print({"1", "1", "2026-11-02", "GRN", "101", "Goods Receipt"}))
+        Assert.Contains("cellTotalQty: 84.00", second)
+        Assert.Contains("cellTotalQTY4Case: 5.00", second)
+    End Sub
+
 End Class
