@@ -24,14 +24,17 @@ Namespace Global.Fennoren.Web.Util4InvoicePrint
             "FROM {0} WHERE StoreCode=@SCode AND GRNDate=@gDate AND GRNSeries=@gSeries AND GRNNumber=@gNumber " &
             "ORDER BY SNo LIMIT NULLIF(@maxLines, 0)"
 
-        ''' <summary>The posted transaction's header as an InvoiceCopy row, or the error's message.</summary>
+        ''' <summary>
+        ''' The posted transaction's header as an InvoiceCopy row, or a message where there is none or
+        ''' on error.
+        ''' </summary>
         Public Shared Function GetInvoiceCopyHeader4Print(ByVal con As DbConnection, ByVal ht As Hashtable) As String
             Return ReadCopy(con, ht, String.Format(HeaderSql, "GRNHeader"), "InvoiceCopy", 0)
         End Function
 
         ''' <summary>
         ''' The posted transaction's lines as InvoiceDetails rows, at most maxLines of them (0: all),
-        ''' or the error's message.
+        ''' or a message where there are none or on error.
         ''' </summary>
         Public Shared Function GetInvoiceCopyDetail4Print(ByVal con As DbConnection, ByVal ht As Hashtable, ByVal maxLines As Integer) As String
             Return ReadCopy(con, ht, String.Format(DetailSql, "GRNDetail"), "InvoiceDetails", maxLines)
@@ -59,7 +62,13 @@ Namespace Global.Fennoren.Web.Util4InvoicePrint
                     Using reader As DbDataReader = cmd.ExecuteReader()
                         copy.Load(reader, LoadOption.OverwriteChanges, rowName)
                     End Using
-                    Return copy.GetXml()
+                    If copy.Tables(0).Rows.Count = 0 Then
+                        Return ht("gSeries") & ht("gNumber") & " of store " & ht("SCode") & " has no " & rowName & " row"
+                    End If
+                    ' With its schema, so the numbers read back as numbers in any culture.
+                    Dim xml As New IO.StringWriter()
+                    copy.WriteXml(xml, XmlWriteMode.WriteSchema)
+                    Return xml.ToString()
                 End Using
             Catch ex As Exception
                 Return ex.Message

@@ -120,11 +120,13 @@ Public Class Rendatro : Implements IInvoicePrint
             Dim dsHeader As DataSet
             If Not ReturnValue Is Nothing Then
                 ' Only header XML with an InvoiceCopy element is loaded. Any other text, such as a
-                ' message from the helper, is not parsed.
+                ' message from the helper, is raised as the error.
                 If ReturnValue.Contains("<InvoiceCopy>") Then
                     xmlReader = New StringReader(ReturnValue)
                     dsHeader = New DataSet()
                     dsHeader.ReadXml(xmlReader)
+                Else
+                    Throw New System.ApplicationException(ReturnValue)
                 End If
             End If
 
@@ -139,6 +141,8 @@ Public Class Rendatro : Implements IInvoicePrint
                     ' Renamed so the table matches DataMember and the "Products.*" binding paths
                     ' set below.
                     dsdetails.Tables(0).TableName = "Products"
+                Else
+                    Throw New System.ApplicationException(DetailsTable)
                 End If
             End If
 
@@ -169,9 +173,9 @@ Public Class Rendatro : Implements IInvoicePrint
             If dsHeader.Tables(0).Rows(0)("TransID") = 4 Then
                 Try
                     ' Single quotes in the series are doubled so the filter text stays well
-                    ' formed. The date is turned into text by the current culture's default
-                    ' format.
-                    Dim strFilter As String = "ReturnDate='" & Print_TransactionDate & "' And ReturnSeries='" & Replace(Print_TransactionSeries, "'", "''") & "' And ReturnStoreCode=" & Print_StoreCode & " And ReturnNumber=" & Print_TransactionNumber & " And ReturnTerminalNumber=" & Print_TerminalNumber & ""
+                    ' formed. The date is written as yyyy-MM-dd, which the database reads the
+                    ' same whatever the culture.
+                    Dim strFilter As String = "ReturnDate='" & Format(Print_TransactionDate, "yyyy-MM-dd") & "' And ReturnSeries='" & Replace(Print_TransactionSeries, "'", "''") & "' And ReturnStoreCode=" & Print_StoreCode & " And ReturnNumber=" & Print_TransactionNumber & " And ReturnTerminalNumber=" & Print_TerminalNumber & ""
 
                     Dim PRRequestHeader1 As New Data4Sql.PRRequestHeader(strFilter, Con)
                     Dim PRPlanMaster1 As New Data4Sql.PRPlanMaster("PRPlanCode=" & PRRequestHeader1.PRPlanCode, Con)
@@ -208,64 +212,67 @@ Public Class Rendatro : Implements IInvoicePrint
             Dim Supplieraddress As String = ""
             Dim SupplierLine As String = ""
 
-            If nodeSP.Attributes.ItemOf("SupplierName").Value <> "" Then
-                rptInvoice.lblSupplierName.Text = nodeSP.Attributes.ItemOf("SupplierName").Value
-            End If
-
-            If nodeSP.Attributes.ItemOf("SPAddress1").Value <> "" Then
-                SupplierLine = SupplierLine + nodeSP.Attributes.ItemOf("SPAddress1").Value
-            End If
-
-            ' Each address part is followed by a comma, so "12 Main St" and "Block B" print as "12
-            ' Main St,Block B," on one line.
-            If SupplierLine <> "" Then
-                SupplierLine = SupplierLine + ","
-            End If
-            If nodeSP.Attributes.ItemOf("SPAddress2").Value <> "" Then
-                SupplierLine = SupplierLine + nodeSP.Attributes.ItemOf("SPAddress2").Value + ","
-            End If
-
-            If SupplierLine <> "" Then
-                Supplieraddress = Supplieraddress + SupplierLine + vbCrLf
-
-            End If
-
-            SupplierLine = ""
-            If nodeSP.Attributes.ItemOf("SPAddress3").Value <> "" Then
-                SupplierLine = SupplierLine + nodeSP.Attributes.ItemOf("SPAddress3").Value
-            End If
-
-            If SupplierLine <> "" Then
-                SupplierLine = SupplierLine + ","
-            End If
-
-            ' A city code of 0 means no city, and the pin code is shown only when a city is
-            ' present. For example, "Near Park", "CHENNAI" and "600001" give "Near Park,chennai -
-            ' 600001".
-            If nodeSP.Attributes.ItemOf("SPCity").Value <> 0 Then
-                SupplierLine = SupplierLine + LCase(nodeSP.Attributes.ItemOf("SPCityName").Value)
-                If nodeSP.Attributes.ItemOf("SPPinCode").Value <> "" Then
-                    SupplierLine = SupplierLine + " - " + nodeSP.Attributes.ItemOf("SPPinCode").Value
+            ' A header without a supplier code leaves the supplier labels as designed.
+            If Not nodeSP Is Nothing Then
+                If nodeSP.Attributes.ItemOf("SupplierName").Value <> "" Then
+                    rptInvoice.lblSupplierName.Text = nodeSP.Attributes.ItemOf("SupplierName").Value
                 End If
+
+                If nodeSP.Attributes.ItemOf("SPAddress1").Value <> "" Then
+                    SupplierLine = SupplierLine + nodeSP.Attributes.ItemOf("SPAddress1").Value
+                End If
+
+                ' Each address part is followed by a comma, so "12 Main St" and "Block B" print as "12
+                ' Main St,Block B," on one line.
+                If SupplierLine <> "" Then
+                    SupplierLine = SupplierLine + ","
+                End If
+                If nodeSP.Attributes.ItemOf("SPAddress2").Value <> "" Then
+                    SupplierLine = SupplierLine + nodeSP.Attributes.ItemOf("SPAddress2").Value + ","
+                End If
+
+                If SupplierLine <> "" Then
+                    Supplieraddress = Supplieraddress + SupplierLine + vbCrLf
+
+                End If
+
+                SupplierLine = ""
+                If nodeSP.Attributes.ItemOf("SPAddress3").Value <> "" Then
+                    SupplierLine = SupplierLine + nodeSP.Attributes.ItemOf("SPAddress3").Value
+                End If
+
+                If SupplierLine <> "" Then
+                    SupplierLine = SupplierLine + ","
+                End If
+
+                ' A city code of 0 means no city, and the pin code is shown only when a city is
+                ' present. For example, "Near Park", "CHENNAI" and "600001" give "Near Park,chennai -
+                ' 600001".
+                If nodeSP.Attributes.ItemOf("SPCity").Value <> 0 Then
+                    SupplierLine = SupplierLine + LCase(nodeSP.Attributes.ItemOf("SPCityName").Value)
+                    If nodeSP.Attributes.ItemOf("SPPinCode").Value <> "" Then
+                        SupplierLine = SupplierLine + " - " + nodeSP.Attributes.ItemOf("SPPinCode").Value
+                    End If
+                End If
+
+
+                If SupplierLine <> "" Then
+                    Supplieraddress = Supplieraddress + SupplierLine + vbCrLf
+
+                End If
+
+
+                If nodeSP.Attributes.ItemOf("SPLandLine").Value <> "" Then
+                    ' The phone number ends with a comma so the TIN can follow on the same line.
+                    Supplieraddress = Supplieraddress + "Phone : " + nodeSP.Attributes.ItemOf("SPLandLine").Value + ","
+                End If
+
+                If nodeSP.Attributes.ItemOf("TDTINNumber").Value <> "" Then
+                    Supplieraddress = Supplieraddress + " TIN No : " + nodeSP.Attributes.ItemOf("TDTINNumber").Value
+                End If
+
+                rptInvoice.lblSupplierAddress.Text = Supplieraddress.ToString
             End If
-
-
-            If SupplierLine <> "" Then
-                Supplieraddress = Supplieraddress + SupplierLine + vbCrLf
-
-            End If
-
-
-            If nodeSP.Attributes.ItemOf("SPLandLine").Value <> "" Then
-                ' The phone number ends with a comma so the TIN can follow on the same line.
-                Supplieraddress = Supplieraddress + "Phone : " + nodeSP.Attributes.ItemOf("SPLandLine").Value + ","
-            End If
-
-            If nodeSP.Attributes.ItemOf("TDTINNumber").Value <> "" Then
-                Supplieraddress = Supplieraddress + " TIN No : " + nodeSP.Attributes.ItemOf("TDTINNumber").Value
-            End If
-
-            rptInvoice.lblSupplierAddress.Text = Supplieraddress.ToString
             '** Supplier Details
 
             currentStep = "8"

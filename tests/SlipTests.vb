@@ -44,6 +44,17 @@ Public Class SlipTests
         Assert.Contains("cellTotalQTY4Case: 5.00", slip)
         Assert.Contains("cellTAmt: 1002.00", slip)
         Assert.Contains("cellNetTAmt: 1142.28", slip)
+
+        ' A site whose culture writes decimal commas reads the amounts as the database gives them.
+        Dim start As New Diagnostics.ProcessStartInfo("mono", """" & Path.Combine(Site, "bin", "PrintSlip.exe") & """ 1 1 2026-11-02 GRN 101 Receipt")
+        start.UseShellExecute = False
+        start.RedirectStandardOutput = True
+        start.EnvironmentVariables("LC_ALL") = "de_DE.UTF-8"
+        Using decimalComma As Diagnostics.Process = Diagnostics.Process.Start(start)
+            Dim printed As String() = Lines(decimalComma.StandardOutput.ReadToEnd())
+            Assert.Contains("cellGRNAmt: 1142,28", printed)
+            Assert.Contains("cellTotalQty: 84,00", printed)
+        End Using
     End Sub
 
     <Fact>
@@ -96,7 +107,7 @@ Public Class SlipTests
     <Fact>
     Public Sub FailureEndsWithTheStep()
         Dim noTransaction = Assert.Throws(Of ApplicationException)(Sub() PrintSlip("1", "1", "2026-11-02", "GRN", "999", "Goods Receipt"))
-        Assert.EndsWith("6", noTransaction.Message)
+        Assert.Equal("GRN999 of store 1 has no InvoiceCopy row4", noTransaction.Message)
         Dim noStore = Assert.Throws(Of ApplicationException)(Sub() PrintSlip("3", "1", "2026-11-02", "GRN", "101", "Goods Receipt"))
         Assert.StartsWith("No row where StoreCode=3 in Stores", noStore.Message)
         Assert.EndsWith("2", noStore.Message)
