@@ -1,4 +1,0 @@
-Partial Class RRendatro
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
