@@ -563,9 +563,7 @@ Public Class Rendatro : Implements IInvoicePrint
         End Get
 
         Set(ByVal Value As Integer)
-            ' Visual Basic names are not case-sensitive, so this is the same field as
-            ' Print_StoreCode.
-            PrinT_StoreCode = Value
+            Print_StoreCode = Value
         End Set
     End Property
 
