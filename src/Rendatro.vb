@@ -61,7 +61,6 @@ Public Class Rendatro : Implements IInvoicePrint
 
             Dim ReturnValue As String
             Dim INDENTNO As String = ""
-            Dim PODATE As String = ""
             Dim EffectPrecision As String
             Dim rptInvoice As New RRendatro()
             Dim ht As Hashtable = New Hashtable()
@@ -271,7 +270,7 @@ Public Class Rendatro : Implements IInvoicePrint
                     Supplieraddress = Supplieraddress + " TIN No : " + nodeSP.Attributes.ItemOf("TDTINNumber").Value
                 End If
 
-                rptInvoice.lblSupplierAddress.Text = Supplieraddress.ToString
+                rptInvoice.lblSupplierAddress.Text = Supplieraddress
             End If
             '** Supplier Details
 
@@ -356,7 +355,7 @@ Public Class Rendatro : Implements IInvoicePrint
                 address = address + "TIN No : " + nodeStore.Attributes.ItemOf("TINNumber").Value
             End If
 
-            rptInvoice.lblStoreAddress.Text = address.ToString
+            rptInvoice.lblStoreAddress.Text = address
             '** Store Address  Details
 
             Dim RHeading As String = ""
